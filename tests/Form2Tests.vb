@@ -15,8 +15,9 @@ Public Class Form2Tests
             form.tek = tek
             form.Show()
             Assert.Equal(FormWindowState.Maximized, state)
-            Assert.Equal(80, TopicList(form).Items.Count)
-            Assert.Equal(highlighted, TopicList(form).SelectedIndex)
+            Dim list = TopicList(form)
+            Assert.Equal(80, list.Items.Count)
+            Assert.Equal(highlighted, list.SelectedIndex)
         End Using
     End Sub
 
@@ -26,8 +27,9 @@ Public Class Form2Tests
     Public Sub DoubleClickSetsTekAndTek2AndCloses(highlight As Integer, tek As Integer, tek2 As Integer)
         Using form As New obuc1.Form2()
             form.Show()
-            TopicList(form).SelectedIndex = highlight
-            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(TopicList(form), {EventArgs.Empty})
+            Dim list = TopicList(form)
+            list.SelectedIndex = highlight
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
             Assert.Equal(tek, form.tek)
             Assert.Equal(tek2, form.tek2)
             Assert.False(form.Visible)
