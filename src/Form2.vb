@@ -15,7 +15,7 @@ Public Class Form2
         tek2 = ListBox1.SelectedIndex + 1
         Me.Close()
     End Sub
-    Private Sub ListBox1_SelectedIndexChanged2(sender As System.Object, e As System.EventArgs) Handles ListBox1.DoubleClick
+    Private Sub ListBox1_DoubleClick(sender As System.Object, e As System.EventArgs) Handles ListBox1.DoubleClick
         ' With no selection, tek becomes -1 and tek2 becomes 0.
         tek = ListBox1.SelectedIndex
         tek2 = ListBox1.SelectedIndex + 1
