@@ -5,9 +5,9 @@ Public Class Form2
         Me.WindowState = FormWindowState.Maximized
         If tek > 0 Then
             ' tek is zero-based and must stay below the 80 items, or setting SelectedIndex throws.
-            ListBox1.SelectedIndex() = tek
+            ListBox1.SelectedIndex = tek
         Else
-            ListBox1.SelectedIndex() = 0
+            ListBox1.SelectedIndex = 0
         End If
     End Sub
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
